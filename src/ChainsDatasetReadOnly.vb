@@ -1,0 +1,2 @@
+Partial Class ChainsDatasetReadOnly
+End Class

@@ -1,0 +1,77 @@
+Imports System.Data.SqlClient
+
+Public Class VendorManagementUtility
+    Implements IDisposable
+
+
+#Region " Declarations "
+
+    Private disposedValue As Boolean = False        ' To detect redundant calls
+#End Region
+#Region " Data Members "
+
+    ''' <summary>Return Connection string to the source database</summary>
+    Private Function GetSqlConnectionString() As String
+
+        Return My.Settings.WICConnectionString
+    End Function
+#End Region
+
+
+
+    ''' <summary>Update Compliance Buy =1 by the provided list of FI</summary>
+    Public Sub UpdateFIForComplianceBuy(ByVal fiNumbers As List(Of String))
+
+        Try
+
+            Using cn As SqlConnection = New SqlConnection(GetSqlConnectionString())
+                Dim cmd As SqlCommand
+
+                cmd = cn.CreateCommand
+                Dim sqlCommandString As String = String.Empty
+                Dim index As Integer = 0
+                For Each fi As String In fiNumbers
+                    Dim paramName As String = "@fi" & index
+                    ' Each number gets its own parameter and its own UPDATE, so one batch marks
+                    ' the whole list. A list of three gives @fi0 to @fi2 and three statements.
+                    sqlCommandString = sqlCommandString & "Update dbo.FI set complianceBuyIn = 1 where fi_nr = " & paramName & ";" & vbNewLine
+                    ' A null number is sent as an empty string rather than as DBNull.
+                    cmd.Parameters.AddWithValue(paramName, If(fi, String.Empty))
+                    index += 1
+                Next
+
+                ' An empty list leaves the command text empty, and ExecuteNonQuery then throws.
+                ' SQL Server accepts at most 2100 parameters per request, so longer lists fail.
+                cmd.CommandText = sqlCommandString
+                cmd.CommandType = CommandType.Text
+
+                cn.Open()
+                cmd.ExecuteNonQuery()
+
+                cmd.Dispose()
+            End Using
+
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Sub
+
+#Region " IDisposable Support "
+    ' This code added by Visual Basic to correctly implement the disposable pattern.
+
+    ' IDisposable
+    Protected Overridable Sub Dispose(ByVal disposing As Boolean)
+        If Not Me.disposedValue Then
+        End If
+        Me.disposedValue = True
+    End Sub
+
+    ' This code added by Visual Basic to correctly implement the disposable pattern.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' Do not change this code.  Put cleanup code in Dispose(ByVal disposing As Boolean) above.
+        Dispose(True)
+        GC.SuppressFinalize(Me)
+    End Sub
+#End Region
+End Class
