@@ -48,6 +48,204 @@ CREATE TABLE [FI] (
 
 -- Shared tables: owners, chains and vendors, which several datasets read and write.
 
+CREATE TABLE [VendorOwner] (
+    [ID] uniqueidentifier NOT NULL,
+    [Name] varchar(50) NOT NULL,
+    [AliasName] varchar(50),
+    [OwnershipTypeCd] char(4) NOT NULL,
+    [BusinessAreaCode] char(3),
+    [BusPhoneNr] char(7),
+    [BusPhoneExt] char(5),
+    [BusFaxNr] char(7),
+    [BusFaxAreaCd] char(3),
+    [EmailAddress] varchar(50),
+    [TaxID] char(15),
+    [ACHBankName] varchar(30),
+    [ACHRoutingNumber] varchar(9),
+    [ACHAccountNumber] varchar(17),
+    [Comment] varchar(8000),
+    [Status] char(1) NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    [ACHAcctTypeCd] char(4),
+    PRIMARY KEY ([ID])
+);
+
+CREATE TABLE [OwnerAddress] (
+    [ID] uniqueidentifier NOT NULL,
+    [VOwn_ID] uniqueidentifier NOT NULL,
+    [AddressTypeCd] char(4),
+    [StreetAddrLine1] varchar(30),
+    [StreetAddrLine2] varchar(30),
+    [Location] varchar(50),
+    [Suite] char(5),
+    [POBox] varchar(10),
+    [City] varchar(30) NOT NULL,
+    [State] char(2) NOT NULL,
+    [ZipCode] char(5) NOT NULL,
+    [ZipPlus4] char(4),
+    [CountyNm] varchar(13),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VOwn_ID]) REFERENCES [VendorOwner] ([ID])
+);
+
+CREATE TABLE [OwnerContact] (
+    [ID] uniqueidentifier NOT NULL,
+    [VOwn_id] uniqueidentifier NOT NULL,
+    [FirstName] varchar(30) NOT NULL,
+    [LastName] varchar(30) NOT NULL,
+    [ContactTypeCd] char(4),
+    [ContactTitle] varchar(30),
+    [BusPhoneNr] char(7),
+    [BusPhoneAreaCd] char(3),
+    [BusFaxNr] char(7),
+    [BusFaxAreaCd] char(3),
+    [EmailAddress] varchar(50),
+    [AddressTypeCd] char(4),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VOwn_id]) REFERENCES [VendorOwner] ([ID])
+);
+
+CREATE TABLE [VendorChain] (
+    [ID] uniqueidentifier NOT NULL,
+    [Name] varchar(50) NOT NULL,
+    [VOwn_ID] uniqueidentifier,
+    [ChainTypeCd] char(4) NOT NULL,
+    [BusinessAreaCode] char(3),
+    [BusPhoneNr] char(7),
+    [BusPhoneExt] char(5),
+    [BusFaxNr] char(7),
+    [BusFaxAreaCd] char(3),
+    [EmailAddress] varchar(50),
+    [TaxID] char(15),
+    [FFChainID] tinyint,
+    [ACHBankName] varchar(30),
+    [ACHRoutingNumber] varchar(9),
+    [ACHAccountNumber] varchar(17),
+    [Status] char(1) NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    [ACHAcctTypeCd] char(4),
+    PRIMARY KEY ([ID])
+);
+
+-- Vendor: VendorReadOnlyDataset's VendorReadOnly columns (GroupTrainingDataset's TVendor is a subset).
+CREATE TABLE [Vendor] (
+    [ID] uniqueidentifier NOT NULL,
+    [LA_ID] uniqueidentifier NOT NULL,
+    [VOwn_ID] uniqueidentifier,
+    [Chain_ID] uniqueidentifier,
+    [FFVendorID] int NOT NULL,
+    [StoreName] varchar(50) NOT NULL,
+    [AliasName] varchar(50),
+    [RetailCoordinator] varchar(40),
+    [RCPhoneAreaCd] char(4),
+    [RCPhoneNr] char(7),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID])
+);
+
+CREATE TABLE [VendorAddress] (
+    [ID] uniqueidentifier NOT NULL,
+    [AddressTypeCd] char(4) NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    [AddressUseCd] char(4) NOT NULL,
+    [StreetAddrLine1] varchar(30),
+    [StreetAddrLine2] varchar(30),
+    [Location] varchar(50),
+    [Suite] char(5),
+    [POBox] varchar(10),
+    [City] varchar(30),
+    [State] char(2),
+    [ZipCode] char(5),
+    [ZipPlus4] char(4),
+    [CountyNm] varchar(13),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+-- VendorPGFactors: the peer-group records (VendorPeerGroupDataset's VendorPeerGroup, VendorDataset's VendorPGFactors).
+CREATE TABLE [VendorPGFactors] (
+    [ID] uniqueidentifier NOT NULL,
+    [RecordedDt] datetime NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    [PGStoreTypeCd] char(4),
+    [PharmacyIn] bit NOT NULL,
+    [StructureCd] char(4),
+    [NumOfRegisters] tinyint,
+    [SqFootage] int,
+    [50PercentIn] bit NOT NULL,
+    [GeographicCd] char(4),
+    [PG_ID] uniqueidentifier,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+-- VendorTraining, TrainingContent, TrainingMethod: GroupTrainingDataset's Training, TrainingContent, TrainingMethod.
+CREATE TABLE [VendorTraining] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    [RecordedDt] datetime NOT NULL,
+    [InteractiveIn] bit,
+    [AnnualIn] bit,
+    [PlannedDt] datetime,
+    [TrainReasonCd] char(4) NOT NULL,
+    [OtherReason] varchar(300),
+    [CompletedDt] datetime,
+    [TrainComment] varchar(max),
+    [AttendNr] smallint,
+    [TicklerIn] bit,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [TrainingContent] (
+    [ID] uniqueidentifier NOT NULL,
+    [VT_ID] uniqueidentifier NOT NULL,
+    [ContentCd] char(4) NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VT_ID]) REFERENCES [VendorTraining] ([ID])
+);
+
+CREATE TABLE [TrainingMethod] (
+    [ID] uniqueidentifier NOT NULL,
+    [VT_ID] uniqueidentifier NOT NULL,
+    [DeliveryMethodCd] char(4) NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VT_ID]) REFERENCES [VendorTraining] ([ID])
+);
+
 -- End of shared tables.
 
 -- Read-only lists (issue 3).
