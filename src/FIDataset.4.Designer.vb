@@ -252,6 +252,7 @@ Partial Public Class FIDataset
         MyBase.Tables.Add(Me.tableFIVendorInfo)
         Me.tableFIParticipantInfo = New FIParticipantInfoDataTable()
         MyBase.Tables.Add(Me.tableFIParticipantInfo)
+        ' FI.Vend_ID is not unique: not nested, or WriteXml would repeat the vendor info under each FI of the vendor
         Me.relationFI_FIVendorInfo = New Global.System.Data.DataRelation("FI_FIVendorInfo", New Global.System.Data.DataColumn() {Me.tableFI.Vend_IDColumn}, New Global.System.Data.DataColumn() {Me.tableFIVendorInfo.Vend_IDColumn}, false)
         Me.Relations.Add(Me.relationFI_FIVendorInfo)
         Me.relationFI_FIParticipantInfo = New Global.System.Data.DataRelation("FI_FIParticipantInfo", New Global.System.Data.DataColumn() {Me.tableFI.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFIParticipantInfo.IDColumn}, false)

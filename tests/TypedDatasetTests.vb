@@ -83,6 +83,21 @@ Public Class TypedDatasetTests
         Assert.Same(fiCopy, copy.FIParticipantInfo.FindByID(fi.ID).FIRow)
     End Sub
 
+    ' FI.Vend_ID is not unique: the vendor info of two FIs of one vendor stays one row.
+    <Fact>
+    Public Sub FIDataset_TwoFIsOfOneVendor_KeepOneVendorInfoThroughXml()
+        Dim ds As New FIDataset()
+        Dim vendorId = Guid.NewGuid()
+        Dim fis = {"0000000001", "0000000002"}.Select(Function(number) ds.FI.AddFIRow(Guid.NewGuid(), number, Guid.NewGuid(), Guid.NewGuid(), vendorId, Guid.NewGuid(), Staff, Guid.NewGuid(),
+                Nothing, Nothing, Nothing, Nothing, Nothing, 0D, 0D, 0D, Nothing, Nothing, False, False, False, 0S, Nothing, Nothing,
+                False, Nothing, Nothing, 0D, Nothing, Nothing, Nothing, False, Nothing, 1, Nothing, Nothing, False, False, Staff, Stamp)).ToArray()
+        ds.FIVendorInfo.AddFIVendorInfoRow(fis(1), 1001, "Corner Market #1", True, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+
+        Dim copy = RoundTrip(ds)
+        Assert.Equal(2, copy.FI.Count)
+        Assert.Equal(1, copy.FIVendorInfo.Count)
+    End Sub
+
     <Fact>
     Public Sub VendorReadOnlyDataset_VendorWithStatusAndOperations_NavigatesAndRoundTrips()
         Dim ds As New VendorReadOnlyDataset()
