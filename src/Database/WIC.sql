@@ -67,6 +67,128 @@ CREATE TABLE [FI] (
 -- End of price surveys.
 
 -- RSR data (issue 8).
+-- VendorAdjustment shows no date column: AdjustmentDt is the one its period bound needs.
+CREATE TABLE [VendorAdjustment] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    [AdjustmentDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [ClaimErrorFile] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [VendorNoticeofChange] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+-- ARF: ARFName, ARFFileName and X993VersionCd are the look-ups ARFD4/ARFD5 show; it shows no date column:
+-- FileDt is the one its period bound needs.
+CREATE TABLE [ARF] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    [VendorAdj_ID] uniqueidentifier,
+    [ARFName] varchar(50),
+    [ARFFileName] varchar(50),
+    [X993VersionCd] char(4),
+    [FileDt] datetime,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID]),
+    FOREIGN KEY ([VendorAdj_ID]) REFERENCES [VendorAdjustment] ([ID])
+);
+
+CREATE TABLE [ARFD4] (
+    [ID] uniqueidentifier NOT NULL,
+    [ARF_ID] uniqueidentifier NOT NULL,
+    [EBTC_ID] uniqueidentifier,
+    [EBTCI_ID] uniqueidentifier,
+    [ClaimedAmt] money NOT NULL,
+    [DiscountAmt] money NOT NULL,
+    [PaidAmt] money NOT NULL,
+    [POSCC] varchar(12),
+    [MRCCd] char(4) NOT NULL,
+    [TraceNr] int,
+    [RecSeqNr] int NOT NULL,
+    [Terminal] varchar(8),
+    [IncludeVenAdjIn] bit,
+    [OutsideHoursCd] char(4),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    [TransmissionDtTime] datetimeoffset NOT NULL,
+    [LocalTxnDtTime] datetimeoffset NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([ARF_ID]) REFERENCES [ARF] ([ID])
+);
+
+CREATE TABLE [ARFE2] (
+    [ID] uniqueidentifier NOT NULL,
+    [ARFD4_ID] uniqueidentifier NOT NULL,
+    [CategoryNr] tinyint NOT NULL,
+    [SubCategoryNr] smallint NOT NULL,
+    [PurchasedUnits] decimal(9,2) NOT NULL,
+    [DP_ID] uniqueidentifier,
+    [DPI_ID] uniqueidentifier,
+    [ClaimedAmt] money NOT NULL,
+    [PaidAmt] money NOT NULL,
+    [MRCCd] char(4) NOT NULL,
+    [OrigAddSeqNr] smallint NOT NULL,
+    [ItemDiscountAmt] money,
+    [UPCPLULength] tinyint,
+    [IncludeVenAdjIn] bit,
+    [HRVACd] char(4),
+    [PriceAmt] money,
+    [StandardDeviation] decimal(9,4),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    [RequestedUnits] decimal(9,2),
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([ARFD4_ID]) REFERENCES [ARFD4] ([ID])
+);
+
+-- ARFD5: VendorDataset's ARFD5 columns; VendorRSRDataset's ARFD5Adjustment reads this table too.
+CREATE TABLE [ARFD5] (
+    [ID] uniqueidentifier NOT NULL,
+    [ARF_ID] uniqueidentifier NOT NULL,
+    [VendorAdj_ID] uniqueidentifier,
+    [AdjustCd] char(4) NOT NULL,
+    [AdjustAmt] money NOT NULL,
+    [CardNr] decimal(19,0),
+    [OrigMessageTypeCd] char(4),
+    [OrigSysTraceAuditNr] int,
+    [OrigAcqInstID] varchar(11),
+    [AdjustMemo] varchar(44) NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [OrigDtTime] datetime,
+    [MessageTypeCd] char(4),
+    [MRCCd] char(4),
+    [TransmissionDtTime] datetimeoffset,
+    [LocalTxnDtTime] datetimeoffset,
+    [InitiatingUserID] varchar(50),
+    [WorkstationID] varchar(20),
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([ARF_ID]) REFERENCES [ARF] ([ID]),
+    FOREIGN KEY ([VendorAdj_ID]) REFERENCES [VendorAdjustment] ([ID])
+);
+
+CREATE TABLE [ScannedDocument] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
 
 -- End of RSR data.
 
