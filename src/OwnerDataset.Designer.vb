@@ -466,6 +466,8 @@ Partial Public Class OwnerDataset
         contactAdapter.Update(rows)
         rows = Me.VendorAddress.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
         vendorAddressAdapter.Update(rows)
+        rows = Me.OwnerAddress.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+        ownerAddressAdapter.Update(rows)
         rows = Me.VendorOwner.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
         ownerAdapter.Update(rows)
         rows = Me.VendorOwner.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added Or Global.System.Data.DataViewRowState.ModifiedCurrent)
@@ -474,8 +476,6 @@ Partial Public Class OwnerDataset
         vendorAddressAdapter.Update(rows)
         rows = Me.OwnerContact.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added Or Global.System.Data.DataViewRowState.ModifiedCurrent)
         contactAdapter.Update(rows)
-        rows = Me.OwnerAddress.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-        ownerAddressAdapter.Update(rows)
         rows = Me.OwnerAddress.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added Or Global.System.Data.DataViewRowState.ModifiedCurrent)
         ownerAddressAdapter.Update(rows)
     End Sub
