@@ -150,6 +150,7 @@ CREATE TABLE [Vendor] (
     [FFVendorID] int NOT NULL,
     [StoreName] varchar(50) NOT NULL,
     [AliasName] varchar(50),
+    [VendorStatusCd] char(4), [ACHDataCd] char(4),
     [RetailCoordinator] varchar(40),
     [RCPhoneAreaCd] char(4),
     [RCPhoneNr] char(7),
@@ -257,6 +258,53 @@ CREATE TABLE [TrainingMethod] (
 -- End of peer groups and group training.
 
 -- Owners (issue 5).
+
+-- CodeType, Code: the code lists; OwnerAddress.AddressTypeCd and Vendor.VendorStatusCd are Code.AssignedCd values.
+CREATE TABLE [CodeType] (
+    [ID] uniqueidentifier NOT NULL,
+    [ShortDc] varchar(25) NOT NULL,
+    PRIMARY KEY ([ID])
+);
+
+CREATE TABLE [Code] (
+    [ID] uniqueidentifier NOT NULL,
+    [CT_ID] uniqueidentifier NOT NULL,
+    [AssignedCd] char(4) NOT NULL,
+    [ShortDc] varchar(50) NOT NULL,
+    [DisplaySeqNr] smallint,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([CT_ID]) REFERENCES [CodeType] ([ID])
+);
+
+-- LocalAgency: OwnerVendorList's FFLocalAgencyID, by Vendor.LA_ID.
+CREATE TABLE [LocalAgency] (
+    [ID] uniqueidentifier NOT NULL,
+    [FFLocalAgencyID] smallint NOT NULL,
+    PRIMARY KEY ([ID])
+);
+
+-- ChainAddress: OwnerChainList's StreetAddrLine1 and City (columns as ChainsDatasetReadOnly's ChainAddressReadOnly).
+CREATE TABLE [ChainAddress] (
+    [ID] uniqueidentifier NOT NULL,
+    [Chain_ID] uniqueidentifier NOT NULL,
+    [AddressTypeCd] char(4),
+    [StreetAddrLine1] varchar(30),
+    [StreetAddrLine2] varchar(30),
+    [Location] varchar(50),
+    [Suite] char(5),
+    [POBox] varchar(10),
+    [City] varchar(30) NOT NULL,
+    [State] char(2) NOT NULL,
+    [ZipCode] char(5) NOT NULL,
+    [ZipPlus4] char(4),
+    [CountyNm] varchar(13),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Chain_ID]) REFERENCES [VendorChain] ([ID])
+);
 
 -- End of owners.
 
