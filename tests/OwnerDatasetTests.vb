@@ -26,7 +26,7 @@ Public Class OwnerDatasetTests
         Assert.Equal(2, ds.VendorOwner.Count)
         Dim owner = ds.VendorOwner.FindByID(New Guid(Alpha))
         Assert.Equal({"MAIL", "PHYS"}, owner.GetOwnerAddressRows().Select(Function(a) a.AddressTypeCd).OrderBy(Function(c) c))
-        Assert.Equal(1, ds.OwnerAddress.Select(Function(a) a.VOwn_ID).Distinct().Count())
+        Assert.Equal(2, ds.OwnerAddress.Count)
         Assert.Equal("Lee", owner.GetOwnerContactRows().Single().LastName)
 
         Dim chains = owner.GetOwnerChainListRows().OrderBy(Function(c) c.Name).ToArray()

@@ -121,7 +121,7 @@ Namespace OwnerDatasetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            'Chains that have an owner; one address per chain: its first by AddressTypeCd DESC.
+            'Chains with an owner; address: the chain's first by AddressTypeCd DESC.
             Me._commandCollection(0).CommandText = "SELECT VendorChain.VOwn_ID AS ID, VendorChain.ID AS ChainID, VendorChain.FFChain"& _ 
                 "ID, VendorChain.Name, ChainAddress.StreetAddrLine1, ChainAddress.City, VendorCha"& _ 
                 "in.Status, (SELECT COUNT(*) FROM Vendor WHERE Vendor.Chain_ID = VendorChain.ID) "& _ 

@@ -125,7 +125,7 @@ Namespace OwnerDatasetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            'Vendors with an owner and no chain; one address per vendor: its first by AddressTypeCd DESC, as GetAllVendorAddress orders them.
+            'Vendors with an owner and no chain; address: the vendor's first by AddressTypeCd DESC.
             Me._commandCollection(0).CommandText = "SELECT Vendor.ID, Vendor.VOwn_ID, Vendor.FFVendorID, Vendor.StoreName, VendorAdd"& _ 
                 "ress.StreetAddrLine1, VendorAddress.City, Vendor.LA_ID, Vendor.VendorStatusCd, V"& _ 
                 "endor.Chain_ID, Vendor.ACHDataCd, LocalAgency.FFLocalAgencyID, Code.ShortDc AS S"& _ 
