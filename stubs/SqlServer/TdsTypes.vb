@@ -200,7 +200,7 @@ Friend Module TdsTypes
                     Case BITN : Return r.U8() <> 0
                     Case INTN
                         Dim i = r.Int(n)
-                        Return If(n = 1, CObj(CByte(i)), If(n = 2, CObj(CShort(i)), If(n = 4, CObj(CInt(i)), CObj(i))))
+                        Return If(n = 1, CObj(CByte(i)), If(n = 2, CObj(CShort(If(i >= &H8000, i - &H10000, i))), If(n = 4, CObj(CInt(i)), CObj(i))))
                     Case FLTN : Return If(n = 4, CDbl(BitConverter.ToSingle(r.Bytes(4), 0)), BitConverter.ToDouble(r.Bytes(8), 0))
                     Case MONEYN
                         If n = 4 Then Return CDec(r.Int(4)) / 10000D
