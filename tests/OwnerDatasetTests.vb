@@ -1,6 +1,5 @@
 Imports TALMEBEX.Services.VendorManagement.Datasets
 Imports TALMEBEX.Services.VendorManagement.Datasets.OwnerDatasetTableAdapters
-Imports Xunit
 
 <Collection("Database")>
 Public Class OwnerDatasetTests
@@ -13,6 +12,10 @@ Public Class OwnerDatasetTests
     Public Sub New(fixture As DatabaseFixture)
         Me.fixture = fixture
     End Sub
+
+    Private Function Scalar(sql As String) As String
+        Return CStr(fixture.Query(sql).Rows(0)(0))
+    End Function
 
     Private Function Count(table As String, id As String) As Integer
         Return fixture.Query($"SELECT ID FROM [{table}] WHERE ID = '{id}'").Rows.Count
@@ -51,13 +54,13 @@ Public Class OwnerDatasetTests
         Dim address = ds.OwnerAddress.AddOwnerAddressRow(Guid.NewGuid(), owner, "MAIL", "7 Pine St", Nothing, Nothing, Nothing, Nothing, "Bend", "OR", "97701", Nothing, Nothing, staff, stamp, staff, stamp)
         Dim contact = ds.OwnerContact.AddOwnerContactRow(Guid.NewGuid(), owner, "Gus", "Gray", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, staff, stamp, staff, stamp)
         ds.SaveOwnerDataset()
-        Assert.Equal("Gamma Grocers", fixture.Query($"SELECT Name FROM VendorOwner WHERE ID = '{NewId}'").Rows(0)(0))
-        Assert.Equal("7 Pine St", fixture.Query($"SELECT StreetAddrLine1 FROM OwnerAddress WHERE VOwn_ID = '{NewId}'").Rows(0)(0))
-        Assert.Equal("Gray", fixture.Query($"SELECT LastName FROM OwnerContact WHERE VOwn_id = '{NewId}'").Rows(0)(0))
+        Assert.Equal("Gamma Grocers", Scalar($"SELECT Name FROM VendorOwner WHERE ID = '{NewId}'"))
+        Assert.Equal("7 Pine St", Scalar($"SELECT StreetAddrLine1 FROM OwnerAddress WHERE VOwn_ID = '{NewId}'"))
+        Assert.Equal("Gray", Scalar($"SELECT LastName FROM OwnerContact WHERE VOwn_id = '{NewId}'"))
 
         owner.Name = "Gamma Market"
         ds.SaveOwnerDataset()
-        Assert.Equal("Gamma Market", fixture.Query($"SELECT Name FROM VendorOwner WHERE ID = '{NewId}'").Rows(0)(0))
+        Assert.Equal("Gamma Market", Scalar($"SELECT Name FROM VendorOwner WHERE ID = '{NewId}'"))
 
         contact.Delete()
         address.Delete()
@@ -76,29 +79,29 @@ Public Class OwnerDatasetTests
         Dim owners As New VendorOwnerTableAdapter()
         Assert.Equal(1, owners.Insert(id, "Delta", Nothing, "CORP", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "A", staff, stamp, staff, stamp, Nothing))
         Assert.Equal(1, owners.Update(id, "Delta 2", Nothing, "CORP", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "A", staff, stamp, staff, stamp, Nothing, id))
-        Assert.Equal("Delta 2", fixture.Query($"SELECT Name FROM VendorOwner WHERE ID = '{NewId}'").Rows(0)(0))
+        Assert.Equal("Delta 2", Scalar($"SELECT Name FROM VendorOwner WHERE ID = '{NewId}'"))
         Assert.Equal(1, owners.Update("Delta 3", Nothing, "CORP", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "A", staff, stamp, staff, stamp, Nothing, id))
-        Assert.Equal("Delta 3", fixture.Query($"SELECT Name FROM VendorOwner WHERE ID = '{NewId}'").Rows(0)(0))
+        Assert.Equal("Delta 3", Scalar($"SELECT Name FROM VendorOwner WHERE ID = '{NewId}'"))
 
         Dim owner = New Guid(Alpha)
         Dim addresses As New OwnerAddressTableAdapter()
         Assert.Equal(1, addresses.Insert(id, owner, "MAIL", "1 A St", Nothing, Nothing, Nothing, Nothing, "Bend", "OR", "97701", Nothing, Nothing, staff, stamp, staff, stamp))
         Assert.Equal(1, addresses.Update(id, owner, "MAIL", "2 A St", Nothing, Nothing, Nothing, Nothing, "Bend", "OR", "97701", Nothing, Nothing, staff, stamp, staff, stamp, id))
         Assert.Equal(1, addresses.Update(owner, "MAIL", "3 A St", Nothing, Nothing, Nothing, Nothing, "Bend", "OR", "97701", Nothing, Nothing, staff, stamp, staff, stamp, id))
-        Assert.Equal("3 A St", fixture.Query($"SELECT StreetAddrLine1 FROM OwnerAddress WHERE ID = '{NewId}'").Rows(0)(0))
+        Assert.Equal("3 A St", Scalar($"SELECT StreetAddrLine1 FROM OwnerAddress WHERE ID = '{NewId}'"))
 
         Dim contacts As New OwnerContactTableAdapter()
         Assert.Equal(1, contacts.Insert(id, owner, "Ed", "Fox", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, staff, stamp, staff, stamp))
         Assert.Equal(1, contacts.Update(id, owner, "Ed", "Fix", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, staff, stamp, staff, stamp, id))
         Assert.Equal(1, contacts.Update(owner, "Ed", "Fax", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, staff, stamp, staff, stamp, id))
-        Assert.Equal("Fax", fixture.Query($"SELECT LastName FROM OwnerContact WHERE ID = '{NewId}'").Rows(0)(0))
+        Assert.Equal("Fax", Scalar($"SELECT LastName FROM OwnerContact WHERE ID = '{NewId}'"))
 
         Dim vendor = New Guid("BB000000-0000-0000-0000-000000000004")
         Dim vendorAddresses As New VendorAddressTableAdapter()
         Assert.Equal(1, vendorAddresses.Insert(id, "PHYS", vendor, "BUSN", "1 B St", Nothing, Nothing, Nothing, Nothing, "Bend", Nothing, Nothing, Nothing, Nothing, staff, stamp, staff, stamp))
         Assert.Equal(1, vendorAddresses.Update(id, "PHYS", vendor, "BUSN", "2 B St", Nothing, Nothing, Nothing, Nothing, "Bend", Nothing, Nothing, Nothing, Nothing, staff, stamp, staff, stamp, id))
         Assert.Equal(1, vendorAddresses.Update("PHYS", vendor, "BUSN", "3 B St", Nothing, Nothing, Nothing, Nothing, "Bend", Nothing, Nothing, Nothing, Nothing, staff, stamp, staff, stamp, id))
-        Assert.Equal("3 B St", fixture.Query($"SELECT StreetAddrLine1 FROM VendorAddress WHERE ID = '{NewId}'").Rows(0)(0))
+        Assert.Equal("3 B St", Scalar($"SELECT StreetAddrLine1 FROM VendorAddress WHERE ID = '{NewId}'"))
 
         Assert.Equal(1, vendorAddresses.Delete(id))
         Assert.Equal(1, contacts.Delete(id))
