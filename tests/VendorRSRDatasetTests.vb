@@ -34,7 +34,7 @@ Public Class VendorRSRDatasetTests
         Assert.Equal({"0000000000A1", "0000000000A2"}, Ids(ds.ClaimErrorFile))
         Assert.Equal({"0000000000A1"}, Ids(ds.VendorNoticeofChange))
         Assert.Equal({"0000000000A1"}, Ids(ds.ScannedDocument))
-        Assert.Equal("A202601.arf", ds.ARFD4(0).ARFFileName)
+        Assert.Equal("A202601.arf", CType(ds.ARFD4.Rows(0), VendorRSRDataset.ARFD4Row).ARFFileName)
     End Sub
 
     <Fact>
