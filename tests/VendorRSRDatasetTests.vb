@@ -84,7 +84,7 @@ Public Class VendorRSRDatasetTests
         ds.SaveRSRVendorDataset()
 
         Dim saved = fixture.Query($"SELECT ARFFileName, Vend_ID FROM ARF WHERE ID = '{arf.ID.ToString().ToUpperInvariant()}'")
-        Assert.Equal("A202601b.arf", saved.Rows(0)("ARFFileName"))
+        Assert.Equal("A202601b.arf", CStr(saved.Rows(0)("ARFFileName")))
         Assert.Equal(VendorA, CType(saved.Rows(0)("Vend_ID"), Guid))
         Dim savedD4 = fixture.Query($"SELECT ARF_ID, PaidAmt FROM ARFD4 WHERE ID = '{d4.ID.ToString().ToUpperInvariant()}'")
         Assert.Equal(arf.ID, CType(savedD4.Rows(0)("ARF_ID"), Guid))
