@@ -250,6 +250,98 @@ CREATE TABLE [TrainingMethod] (
 
 -- Read-only lists (issue 3).
 
+CREATE TABLE [ChainAddress] (
+    [ID] uniqueidentifier NOT NULL,
+    [Chain_ID] uniqueidentifier NOT NULL,
+    [AddressTypeCd] char(4),
+    [StreetAddrLine1] varchar(30),
+    [StreetAddrLine2] varchar(30),
+    [Location] varchar(50),
+    [Suite] char(5),
+    [POBox] varchar(10),
+    [City] varchar(30) NOT NULL,
+    [State] char(2) NOT NULL,
+    [ZipCode] char(5) NOT NULL,
+    [ZipPlus4] char(4),
+    [CountyNm] varchar(13),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Chain_ID]) REFERENCES [VendorChain] ([ID])
+);
+
+CREATE TABLE [ChainContact] (
+    [ID] uniqueidentifier NOT NULL,
+    [Chain_ID] uniqueidentifier NOT NULL,
+    [FirstName] varchar(30) NOT NULL,
+    [LastName] varchar(30) NOT NULL,
+    [ContactTypeCd] char(4),
+    [ContactTitle] varchar(30),
+    [BusPhoneNr] char(7),
+    [BusPhoneAreaCd] char(3),
+    [BusFaxNr] char(7),
+    [BusFaxAreaCd] char(3),
+    [EmailAddress] varchar(50),
+    [AddressTypeCd] char(4),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Chain_ID]) REFERENCES [VendorChain] ([ID])
+);
+
+-- Wholesaler: WholesalersDataset's Wholesaler columns (WholesalerDatasetReadOnly reads a subset).
+CREATE TABLE [Wholesaler] (
+    [ID] uniqueidentifier NOT NULL,
+    [Name] varchar(50) NOT NULL,
+    [GroceryIn] bit NOT NULL,
+    [PharmacyIn] bit NOT NULL,
+    [FormulaIn] bit NOT NULL,
+    [BusinessAreaCode] char(3),
+    [BusPhoneNr] char(7),
+    [BusPhoneExt] char(5),
+    [AltBusinessAreaCode] char(3),
+    [AltBusPhoneNr] char(7),
+    [AltBusPhoneExt] char(5),
+    [BusFaxNr] char(7),
+    [BusFaxAreaCd] char(3),
+    [EmailAddress] varchar(50),
+    [TaxID] char(15),
+    [LicenseNr] varchar(30),
+    [StateAbbreviation] char(2),
+    [Status] char(1) NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID])
+);
+
+CREATE TABLE [WholesalerAddress] (
+    [ID] uniqueidentifier NOT NULL,
+    [Wholesaler_ID] uniqueidentifier NOT NULL,
+    [AddressTypeCd] char(4),
+    [StreetAddrLine1] varchar(30),
+    [StreetAddrLine2] varchar(30),
+    [Location] varchar(50),
+    [Suite] char(5),
+    [POBox] varchar(10),
+    [City] varchar(30) NOT NULL,
+    [State] char(2) NOT NULL,
+    [ZipCode] char(5) NOT NULL,
+    [ZipPlus4] char(4),
+    [CountyNm] varchar(13),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Wholesaler_ID]) REFERENCES [Wholesaler] ([ID])
+);
+
 -- End of read-only lists.
 
 -- Peer groups and group training (issue 4).
