@@ -1,6 +1,3 @@
-Imports TALMEBEX.Services.VendorManagement.Datasets
-Imports Xunit
-
 <Collection("Database")>
 Public Class ReadOnlyDatasetTests
     Private ReadOnly fixture As DatabaseFixture
