@@ -251,7 +251,27 @@ CREATE TABLE [TrainingMethod] (
 
 -- Read-only lists (issue 3).
 
--- ChainAddress: defined in the Owners section (issue 5), with the same columns.
+CREATE TABLE [ChainAddress] (
+    [ID] uniqueidentifier NOT NULL,
+    [Chain_ID] uniqueidentifier NOT NULL,
+    [AddressTypeCd] char(4),
+    [StreetAddrLine1] varchar(30),
+    [StreetAddrLine2] varchar(30),
+    [Location] varchar(50),
+    [Suite] char(5),
+    [POBox] varchar(10),
+    [City] varchar(30) NOT NULL,
+    [State] char(2) NOT NULL,
+    [ZipCode] char(5) NOT NULL,
+    [ZipPlus4] char(4),
+    [CountyNm] varchar(13),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Chain_ID]) REFERENCES [VendorChain] ([ID])
+);
 
 CREATE TABLE [ChainContact] (
     [ID] uniqueidentifier NOT NULL,
@@ -353,29 +373,6 @@ CREATE TABLE [LocalAgency] (
     [ID] uniqueidentifier NOT NULL,
     [FFLocalAgencyID] smallint NOT NULL,
     PRIMARY KEY ([ID])
-);
-
--- ChainAddress: OwnerChainList's StreetAddrLine1 and City (columns as ChainsDatasetReadOnly's ChainAddressReadOnly).
-CREATE TABLE [ChainAddress] (
-    [ID] uniqueidentifier NOT NULL,
-    [Chain_ID] uniqueidentifier NOT NULL,
-    [AddressTypeCd] char(4),
-    [StreetAddrLine1] varchar(30),
-    [StreetAddrLine2] varchar(30),
-    [Location] varchar(50),
-    [Suite] char(5),
-    [POBox] varchar(10),
-    [City] varchar(30) NOT NULL,
-    [State] char(2) NOT NULL,
-    [ZipCode] char(5) NOT NULL,
-    [ZipPlus4] char(4),
-    [CountyNm] varchar(13),
-    [InsertStfpID] uniqueidentifier NOT NULL,
-    [InsertDt] datetime NOT NULL,
-    [ModifyStfpID] uniqueidentifier NOT NULL,
-    [ModifyDt] datetime NOT NULL,
-    PRIMARY KEY ([ID]),
-    FOREIGN KEY ([Chain_ID]) REFERENCES [VendorChain] ([ID])
 );
 
 -- End of owners.
