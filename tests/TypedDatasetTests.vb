@@ -1,7 +1,4 @@
-Imports System.IO
 Imports System.Xml.Schema
-Imports TALMEBEX.Services.VendorManagement.Datasets
-Imports Xunit
 
 ' The four typed datasets that callers fill row by row and pass on as XML; no database.
 Public Class TypedDatasetTests
