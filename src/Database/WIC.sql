@@ -71,5 +71,342 @@ CREATE TABLE [FI] (
 -- End of RSR data.
 
 -- Vendor records (issue 7).
+-- VendorDataset's own tables; most carry only ID and the keys that its relations name.
+CREATE TABLE [VendorContact] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    [FirstName] varchar(30) NOT NULL,
+    [LastName] varchar(30) NOT NULL,
+    [ContactTypeCd] char(4),
+    [ContactTitle] varchar(30),
+    [BusPhoneNr] char(7),
+    [BusPhoneAreaCd] char(3),
+    [BusFaxNr] char(7),
+    [BusFaxAreaCd] char(3),
+    [EmailAddress] varchar(50),
+    [AddressTypeCd] char(4),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [VendorWholesaler] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [VendorEventLog] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [VendorApplication] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [VendorFeedback] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [VendorFeedbackAction] (
+    [ID] uniqueidentifier NOT NULL,
+    [VFeed_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VFeed_ID]) REFERENCES [VendorFeedback] ([ID])
+);
+
+CREATE TABLE [VendorEducationalBuy] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [VendorRoutineMonitoring] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [RoutineMonitoringViolation] (
+    [ID] uniqueidentifier NOT NULL,
+    [VRM_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VRM_ID]) REFERENCES [VendorRoutineMonitoring] ([ID])
+);
+
+CREATE TABLE [RoutineMonitoringChecklist] (
+    [ID] uniqueidentifier NOT NULL,
+    [VRM_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VRM_ID]) REFERENCES [VendorRoutineMonitoring] ([ID])
+);
+
+CREATE TABLE [RoutineMonitoringAction] (
+    [ID] uniqueidentifier NOT NULL,
+    [VRM_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VRM_ID]) REFERENCES [VendorRoutineMonitoring] ([ID])
+);
+
+CREATE TABLE [FoodWaiver] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [VendorInvestigation] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [VendorInvestActivity] (
+    [ID] uniqueidentifier NOT NULL,
+    [VInv_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VInv_ID]) REFERENCES [VendorInvestigation] ([ID])
+);
+
+CREATE TABLE [VendorRisk] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    [VInv_ID] uniqueidentifier,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID]),
+    FOREIGN KEY ([VInv_ID]) REFERENCES [VendorInvestigation] ([ID])
+);
+
+CREATE TABLE [VendorInvestAction] (
+    [ID] uniqueidentifier NOT NULL,
+    [VIAct_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VIAct_ID]) REFERENCES [VendorInvestActivity] ([ID])
+);
+
+CREATE TABLE [VendorInvestFI] (
+    [ID] uniqueidentifier NOT NULL,
+    [VIAct_ID] uniqueidentifier NOT NULL,
+    [ARFD4_ID] uniqueidentifier,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VIAct_ID]) REFERENCES [VendorInvestActivity] ([ID]),
+    FOREIGN KEY ([ARFD4_ID]) REFERENCES [ARFD4] ([ID])
+);
+
+CREATE TABLE [VendorInvestFood] (
+    [ID] uniqueidentifier NOT NULL,
+    [VIAct_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VIAct_ID]) REFERENCES [VendorInvestActivity] ([ID])
+);
+
+CREATE TABLE [CivilMoneyPenalty] (
+    [ID] uniqueidentifier NOT NULL,
+    [VInv_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VInv_ID]) REFERENCES [VendorInvestigation] ([ID])
+);
+
+CREATE TABLE [LimitingCriteriaChecklist] (
+    [ID] uniqueidentifier NOT NULL,
+    [VApp_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VApp_ID]) REFERENCES [VendorApplication] ([ID])
+);
+
+CREATE TABLE [SelectionCriteriaChecklist] (
+    [ID] uniqueidentifier NOT NULL,
+    [VApp_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VApp_ID]) REFERENCES [VendorApplication] ([ID])
+);
+
+CREATE TABLE [VendorIneligibleReason] (
+    [ID] uniqueidentifier NOT NULL,
+    [VApp_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VApp_ID]) REFERENCES [VendorApplication] ([ID])
+);
+
+CREATE TABLE [ApplicationMilestone] (
+    [ID] uniqueidentifier NOT NULL,
+    [VApp_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VApp_ID]) REFERENCES [VendorApplication] ([ID])
+);
+
+CREATE TABLE [VendorFeedbackViolation] (
+    [ID] uniqueidentifier NOT NULL,
+    [VFeed_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VFeed_ID]) REFERENCES [VendorFeedback] ([ID])
+);
+
+CREATE TABLE [VendorMonthlySales] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [EducationalBuyTransaction] (
+    [ID] uniqueidentifier NOT NULL,
+    [EdBuy_ID] uniqueidentifier NOT NULL,
+    [ARFD4_ID] uniqueidentifier,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([EdBuy_ID]) REFERENCES [VendorEducationalBuy] ([ID]),
+    FOREIGN KEY ([ARFD4_ID]) REFERENCES [ARFD4] ([ID])
+);
+
+CREATE TABLE [EducationalBuyChecklist] (
+    [ID] uniqueidentifier NOT NULL,
+    [EdBuy_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([EdBuy_ID]) REFERENCES [VendorEducationalBuy] ([ID])
+);
+
+CREATE TABLE [VendorSales] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [ComplianceBuyChecklist] (
+    [ID] uniqueidentifier NOT NULL,
+    [VIAct_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VIAct_ID]) REFERENCES [VendorInvestActivity] ([ID])
+);
+
+CREATE TABLE [VendorInvActViolation] (
+    [ID] uniqueidentifier NOT NULL,
+    [VIAct_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VIAct_ID]) REFERENCES [VendorInvestActivity] ([ID])
+);
+
+CREATE TABLE [Vendor798IncomeTracking] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [VendorStatus] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    [VendorStatusCd] char(4) NOT NULL,
+    [StatusChgReasonCd] char(4),
+    [RecordedDt] datetime NOT NULL,
+    [AppealedIneligIn] bit NOT NULL,
+    [DisqualificationEndDt] datetime,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [VendorTermination] (
+    [ID] uniqueidentifier NOT NULL,
+    [VStat_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VStat_ID]) REFERENCES [VendorStatus] ([ID])
+);
+
+CREATE TABLE [VendorInvestAppeal] (
+    [ID] uniqueidentifier NOT NULL,
+    [VInv_ID] uniqueidentifier NOT NULL,
+    [VStat_ID] uniqueidentifier,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VInv_ID]) REFERENCES [VendorInvestigation] ([ID]),
+    FOREIGN KEY ([VStat_ID]) REFERENCES [VendorStatus] ([ID])
+);
+
+CREATE TABLE [VendorStatusAppeal] (
+    [ID] uniqueidentifier NOT NULL,
+    [VStat_ID] uniqueidentifier NOT NULL,
+    [VInv_ID] uniqueidentifier,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VStat_ID]) REFERENCES [VendorStatus] ([ID]),
+    FOREIGN KEY ([VInv_ID]) REFERENCES [VendorInvestigation] ([ID])
+);
+
+CREATE TABLE [VendorOperations] (
+    [ID] uniqueidentifier NOT NULL,
+    [RecordedDt] datetime NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    [BusinessYearStartDt] datetime,
+    [BusinessYearEndDt] datetime,
+    [LicenseNr] varchar(30),
+    [StateAbbreviation] char(2),
+    [TipStoreTypeCd] char(4),
+    [FoodStampID] char(7),
+    [PriceSurveyPrintIn] bit,
+    [ScannersCd] char(4),
+    [ScansWICFoodsCd] char(4),
+    [EBTLanesNr] tinyint,
+    [SundayIn] bit NOT NULL,
+    [MondayIn] bit NOT NULL,
+    [TuesdayIn] bit NOT NULL,
+    [WednesdayIn] bit NOT NULL,
+    [ThursdayIn] bit NOT NULL,
+    [FridayIn] bit NOT NULL,
+    [SaturdayIn] bit NOT NULL,
+    [AllDayIn] bit NOT NULL,
+    [SundayBeginTime] datetime,
+    [SundayEndTime] datetime,
+    [MondayBeginTime] datetime,
+    [MondayEndTime] datetime,
+    [TuesdayBeginTime] datetime,
+    [TuesdayEndTime] datetime,
+    [WednesdayBeginTime] datetime,
+    [WednesdayEndTime] datetime,
+    [ThursdayBeginTime] datetime,
+    [ThursdayEndTime] datetime,
+    [FridayBeginTime] datetime,
+    [FridayEndTime] datetime,
+    [SaturdayBeginTime] datetime,
+    [SaturdayEndTime] datetime,
+    [ACHIn] bit NOT NULL,
+    [ACHDataCd] char(4),
+    [ACHBankName] varchar(30),
+    [ACHRoutingNumber] varchar(9),
+    [ACHAccountNumber] varchar(17),
+    [ForwardInstitutionID] uniqueidentifier,
+    [AcquiringInstitutionID] uniqueidentifier,
+    [ECRSystemCd] char(4),
+    [Version4In] bit,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    [TimeZone] varchar(50),
+    [ACHAcctTypeCd] char(4),
+    [APLTypeCd] char(4),
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [RoutineMonitoringBuyTransaction] (
+    [ID] uniqueidentifier NOT NULL,
+    [VRM_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([VRM_ID]) REFERENCES [VendorRoutineMonitoring] ([ID])
+);
 
 -- End of vendor records.
