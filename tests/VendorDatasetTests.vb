@@ -65,13 +65,13 @@ Public Class VendorDatasetTests
         Assert.Equal(arf.ID, saved.Rows(0)(1))
         Assert.Equal(v.ID, saved.Rows(0)(2))
         Assert.Equal(v.ID, saved.Rows(0)(3))
-        Assert.Equal("Buyer", fixture.Query("SELECT [LastName] FROM [VendorContact] WHERE [Vend_ID] = '" & v.ID.ToString().ToUpper() & "'").Rows(0)(0))
-        Assert.Equal("Salem", fixture.Query("SELECT [City] FROM [VendorAddress] WHERE [Vend_ID] = '" & v.ID.ToString().ToUpper() & "'").Rows(0)(0))
+        Assert.Equal("Buyer", CStr(fixture.Query("SELECT [LastName] FROM [VendorContact] WHERE [Vend_ID] = '" & v.ID.ToString().ToUpper() & "'").Rows(0)(0)))
+        Assert.Equal("Salem", CStr(fixture.Query("SELECT [City] FROM [VendorAddress] WHERE [Vend_ID] = '" & v.ID.ToString().ToUpper() & "'").Rows(0)(0)))
 
         contact.LastName = "Seller"
         ds.SaveVendorDataset()
 
-        Assert.Equal("Seller", fixture.Query("SELECT [LastName] FROM [VendorContact] WHERE [ID] = '" & contact.ID.ToString().ToUpper() & "'").Rows(0)(0))
+        Assert.Equal("Seller", CStr(fixture.Query("SELECT [LastName] FROM [VendorContact] WHERE [ID] = '" & contact.ID.ToString().ToUpper() & "'").Rows(0)(0)))
         Assert.Equal(2, Count("VendorContact", "1 = 1"))
 
         For Each row As DataRow In New DataRow() {fi, act, inv, d4, arf, contact, address, v}
@@ -82,8 +82,8 @@ Public Class VendorDatasetTests
         For Each table In New String() {"VendorInvestFI", "VendorInvestActivity", "VendorInvestigation", "ARFD4", "ARF", "VendorAddress"}
             Assert.Equal(0, Count(table, "1 = 1"))
         Next
-        Assert.Equal("Other", fixture.Query("SELECT [LastName] FROM [VendorContact]").Rows(0)(0))
-        Assert.Equal("Corner Market", fixture.Query("SELECT [StoreName] FROM [Vendor]").Rows(0)(0))
+        Assert.Equal("Other", CStr(fixture.Query("SELECT [LastName] FROM [VendorContact]").Rows(0)(0)))
+        Assert.Equal("Corner Market", CStr(fixture.Query("SELECT [StoreName] FROM [Vendor]").Rows(0)(0)))
     End Sub
 
     <Fact>
