@@ -65,7 +65,6 @@ Namespace VendorDatasetTableAdapters
             tableMapping.ColumnMappings.Add("ModifyDt", "ModifyDt")
             tableMapping.ColumnMappings.Add("TransmissionDtTime", "TransmissionDtTime")
             tableMapping.ColumnMappings.Add("LocalTxnDtTime", "LocalTxnDtTime")
-            tableMapping.ColumnMappings.Add("ARFName", "ARFName")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
@@ -77,10 +76,10 @@ Namespace VendorDatasetTableAdapters
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [ARFD4] ([ID], [ARF_ID], [EBTC_ID], [EBTCI_ID], [ClaimedAmt], [Disco"& _ 
                 "untAmt], [PaidAmt], [POSCC], [MRCCd], [TraceNr], [RecSeqNr], [Terminal], [Includ"& _ 
                 "eVenAdjIn], [OutsideHoursCd], [InsertStfpID], [InsertDt], [ModifyStfpID], [Modif"& _ 
-                "yDt], [TransmissionDtTime], [LocalTxnDtTime], [ARFName]) VALUES (@ID, @ARF_ID, @"& _ 
-                "EBTC_ID, @EBTCI_ID, @ClaimedAmt, @DiscountAmt, @PaidAmt, @POSCC, @MRCCd, @TraceN"& _ 
-                "r, @RecSeqNr, @Terminal, @IncludeVenAdjIn, @OutsideHoursCd, @InsertStfpID, @Inse"& _ 
-                "rtDt, @ModifyStfpID, @ModifyDt, @TransmissionDtTime, @LocalTxnDtTime, @ARFName)"
+                "yDt], [TransmissionDtTime], [LocalTxnDtTime]) VALUES (@ID, @ARF_ID, @EBTC_ID, @E"& _ 
+                "BTCI_ID, @ClaimedAmt, @DiscountAmt, @PaidAmt, @POSCC, @MRCCd, @TraceNr, @RecSeqN"& _ 
+                "r, @Terminal, @IncludeVenAdjIn, @OutsideHoursCd, @InsertStfpID, @InsertDt, @Modi"& _ 
+                "fyStfpID, @ModifyDt, @TransmissionDtTime, @LocalTxnDtTime)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ARF_ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ARF_ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -102,7 +101,6 @@ Namespace VendorDatasetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ModifyDt", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ModifyDt", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TransmissionDtTime", Global.System.Data.SqlDbType.DateTimeOffset, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TransmissionDtTime", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LocalTxnDtTime", Global.System.Data.SqlDbType.DateTimeOffset, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LocalTxnDtTime", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ARFName", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ARFName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [ARFD4] SET [ID] = @ID, [ARF_ID] = @ARF_ID, [EBTC_ID] = @EBTC_ID, [EBTCI_"& _ 
@@ -111,8 +109,8 @@ Namespace VendorDatasetTableAdapters
                 "eqNr] = @RecSeqNr, [Terminal] = @Terminal, [IncludeVenAdjIn] = @IncludeVenAdjIn,"& _ 
                 " [OutsideHoursCd] = @OutsideHoursCd, [InsertStfpID] = @InsertStfpID, [InsertDt] "& _ 
                 "= @InsertDt, [ModifyStfpID] = @ModifyStfpID, [ModifyDt] = @ModifyDt, [Transmissi"& _ 
-                "onDtTime] = @TransmissionDtTime, [LocalTxnDtTime] = @LocalTxnDtTime, [ARFName] ="& _ 
-                " @ARFName WHERE (([ID] = @Original_ID))"
+                "onDtTime] = @TransmissionDtTime, [LocalTxnDtTime] = @LocalTxnDtTime WHERE (([ID]"& _ 
+                " = @Original_ID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ARF_ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ARF_ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -134,7 +132,6 @@ Namespace VendorDatasetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ModifyDt", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ModifyDt", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TransmissionDtTime", Global.System.Data.SqlDbType.DateTimeOffset, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TransmissionDtTime", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LocalTxnDtTime", Global.System.Data.SqlDbType.DateTimeOffset, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LocalTxnDtTime", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ARFName", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ARFName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
         

@@ -64,7 +64,6 @@ Namespace VendorDatasetTableAdapters
             tableMapping.ColumnMappings.Add("LocalTxnDtTime", "LocalTxnDtTime")
             tableMapping.ColumnMappings.Add("InitiatingUserID", "InitiatingUserID")
             tableMapping.ColumnMappings.Add("WorkstationID", "WorkstationID")
-            tableMapping.ColumnMappings.Add("ARFName", "ARFName")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
@@ -76,11 +75,11 @@ Namespace VendorDatasetTableAdapters
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [ARFD5] ([ID], [ARF_ID], [VendorAdj_ID], [AdjustCd], [AdjustAmt], [C"& _ 
                 "ardNr], [OrigMessageTypeCd], [OrigSysTraceAuditNr], [OrigAcqInstID], [AdjustMemo"& _ 
                 "], [InsertStfpID], [InsertDt], [OrigDtTime], [MessageTypeCd], [MRCCd], [Transmis"& _ 
-                "sionDtTime], [LocalTxnDtTime], [InitiatingUserID], [WorkstationID], [ARFName]) V"& _ 
-                "ALUES (@ID, @ARF_ID, @VendorAdj_ID, @AdjustCd, @AdjustAmt, @CardNr, @OrigMessage"& _ 
-                "TypeCd, @OrigSysTraceAuditNr, @OrigAcqInstID, @AdjustMemo, @InsertStfpID, @Inser"& _ 
-                "tDt, @OrigDtTime, @MessageTypeCd, @MRCCd, @TransmissionDtTime, @LocalTxnDtTime, "& _ 
-                "@InitiatingUserID, @WorkstationID, @ARFName)"
+                "sionDtTime], [LocalTxnDtTime], [InitiatingUserID], [WorkstationID]) VALUES (@ID,"& _ 
+                " @ARF_ID, @VendorAdj_ID, @AdjustCd, @AdjustAmt, @CardNr, @OrigMessageTypeCd, @Or"& _ 
+                "igSysTraceAuditNr, @OrigAcqInstID, @AdjustMemo, @InsertStfpID, @InsertDt, @OrigD"& _ 
+                "tTime, @MessageTypeCd, @MRCCd, @TransmissionDtTime, @LocalTxnDtTime, @Initiating"& _ 
+                "UserID, @WorkstationID)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ARF_ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ARF_ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -101,7 +100,6 @@ Namespace VendorDatasetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LocalTxnDtTime", Global.System.Data.SqlDbType.DateTimeOffset, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LocalTxnDtTime", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@InitiatingUserID", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "InitiatingUserID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@WorkstationID", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "WorkstationID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ARFName", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ARFName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [ARFD5] SET [ID] = @ID, [ARF_ID] = @ARF_ID, [VendorAdj_ID] = @VendorAdj_I"& _ 
@@ -111,8 +109,7 @@ Namespace VendorDatasetTableAdapters
                 "@InsertStfpID, [InsertDt] = @InsertDt, [OrigDtTime] = @OrigDtTime, [MessageTypeC"& _ 
                 "d] = @MessageTypeCd, [MRCCd] = @MRCCd, [TransmissionDtTime] = @TransmissionDtTim"& _ 
                 "e, [LocalTxnDtTime] = @LocalTxnDtTime, [InitiatingUserID] = @InitiatingUserID, ["& _ 
-                "WorkstationID] = @WorkstationID, [ARFName] = @ARFName WHERE (([ID] = @Original_I"& _ 
-                "D))"
+                "WorkstationID] = @WorkstationID WHERE (([ID] = @Original_ID))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ARF_ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ARF_ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -133,7 +130,6 @@ Namespace VendorDatasetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LocalTxnDtTime", Global.System.Data.SqlDbType.DateTimeOffset, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LocalTxnDtTime", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@InitiatingUserID", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "InitiatingUserID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@WorkstationID", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "WorkstationID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ARFName", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ARFName", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ID", Global.System.Data.SqlDbType.UniqueIdentifier, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
         
