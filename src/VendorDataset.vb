@@ -157,7 +157,7 @@ Partial Public Class VendorDataset
         civilMoneyPenaltyAdapter.Update(rows)
         rows = VendorInvestigation.Select(Nothing, Nothing, DataViewRowState.Deleted)
         vendorInvestigationAdapter.Update(rows)
-        ' VendorInvestAppeal, VendorInvestFI and EducationalBuyTransaction also point at these three.
+        ' VendorInvestAppeal points at VendorStatus, VendorInvestFI and EducationalBuyTransaction at ARFD4.
         rows = VendorStatus.Select(Nothing, Nothing, DataViewRowState.Deleted)
         vendorStatusAdapter.Update(rows)
         rows = ARFD4.Select(Nothing, Nothing, DataViewRowState.Deleted)
