@@ -262,6 +262,168 @@ CREATE TABLE [TrainingMethod] (
 
 -- Price surveys (issue 6).
 
+-- PeerGroup, ProductContainer, DetailProduct: the look-ups PriceSurveyDataset's read-only columns join
+-- (PeerGroupNumber; a container's Name, ContainerSizeCd, Quantity; a product's UPC, Description and cvv flag CVVIn).
+CREATE TABLE [PeerGroup] (
+    [ID] uniqueidentifier NOT NULL,
+    [PeerGroupNumber] tinyint NOT NULL,
+    PRIMARY KEY ([ID])
+);
+
+CREATE TABLE [ProductContainer] (
+    [ID] uniqueidentifier NOT NULL,
+    [Name] varchar(50) NOT NULL,
+    [ContainerSizeCd] char(4),
+    [Quantity] decimal(9,2),
+    PRIMARY KEY ([ID])
+);
+
+CREATE TABLE [DetailProduct] (
+    [ID] uniqueidentifier NOT NULL,
+    [PCon_ID] uniqueidentifier NOT NULL,
+    [UPC] varchar(17),
+    [Description] varchar(50) NOT NULL,
+    [CVVIn] bit NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([PCon_ID]) REFERENCES [ProductContainer] ([ID])
+);
+
+CREATE TABLE [SurveyList] (
+    [ID] uniqueidentifier NOT NULL,
+    [Name] varchar(50) NOT NULL,
+    [HasMultiplesIn] bit NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID])
+);
+
+CREATE TABLE [SurveyListDetail] (
+    [ID] uniqueidentifier NOT NULL,
+    [SL_ID] uniqueidentifier NOT NULL,
+    [DP_ID] uniqueidentifier NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([SL_ID]) REFERENCES [SurveyList] ([ID]),
+    FOREIGN KEY ([DP_ID]) REFERENCES [DetailProduct] ([ID])
+);
+
+CREATE TABLE [PriceSurvey] (
+    [ID] uniqueidentifier NOT NULL,
+    [SL_ID] uniqueidentifier NOT NULL,
+    [Name] varchar(50) NOT NULL,
+    [DueDt] datetime NOT NULL,
+    [TypeCd] char(4) NOT NULL,
+    [PrintIn] bit NOT NULL,
+    [Status] char(1) NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([SL_ID]) REFERENCES [SurveyList] ([ID])
+);
+
+CREATE TABLE [SurveyResult] (
+    [ID] uniqueidentifier NOT NULL,
+    [PS_ID] uniqueidentifier NOT NULL,
+    [ProcessDt] datetime NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([PS_ID]) REFERENCES [PriceSurvey] ([ID])
+);
+
+CREATE TABLE [ContainerPeerGroup] (
+    [ID] uniqueidentifier NOT NULL,
+    [PCon_ID] uniqueidentifier NOT NULL,
+    [PG_ID] uniqueidentifier NOT NULL,
+    [PriceAmt] money NOT NULL,
+    [StandardDeviation] decimal(19,4),
+    [Factor] decimal(9,4) NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    [EffectiveDt] datetimeoffset NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([PCon_ID]) REFERENCES [ProductContainer] ([ID]),
+    FOREIGN KEY ([PG_ID]) REFERENCES [PeerGroup] ([ID])
+);
+
+CREATE TABLE [SurveyResultsDetail] (
+    [ID] uniqueidentifier NOT NULL,
+    [SR_ID] uniqueidentifier NOT NULL,
+    [CPG_ID] uniqueidentifier,
+    [OLDCPG_ID] uniqueidentifier,
+    [Sample] smallint,
+    [AvgPriceAmt] money,
+    [OverridePriceAmt] money,
+    [OverrideStandardDeviation] decimal(19,4),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    [StandardDeviation] decimal(19,4),
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([SR_ID]) REFERENCES [SurveyResult] ([ID]),
+    FOREIGN KEY ([CPG_ID]) REFERENCES [ContainerPeerGroup] ([ID])
+);
+
+CREATE TABLE [SurveyVendor] (
+    [ID] uniqueidentifier NOT NULL,
+    [PS_ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    [ReceivedDt] datetime,
+    [Completeddt] datetime,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([PS_ID]) REFERENCES [PriceSurvey] ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [SurveyProduct] (
+    [ID] uniqueidentifier NOT NULL,
+    [SV_ID] uniqueidentifier NOT NULL,
+    [DP_ID] uniqueidentifier NOT NULL,
+    [PriceAmt] money,
+    [ExternalIn] bit NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([SV_ID]) REFERENCES [SurveyVendor] ([ID]),
+    FOREIGN KEY ([DP_ID]) REFERENCES [DetailProduct] ([ID])
+);
+
+CREATE TABLE [DetailProductPeerGroup] (
+    [ID] uniqueidentifier NOT NULL,
+    [DP_ID] uniqueidentifier NOT NULL,
+    [PG_ID] uniqueidentifier NOT NULL,
+    [SubCatLevelIn] bit,
+    [PriceAmt] money NOT NULL,
+    [StandardDeviation] decimal(19,4),
+    [Factor] decimal(9,4) NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [EffectiveDt] datetimeoffset NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([DP_ID]) REFERENCES [DetailProduct] ([ID]),
+    FOREIGN KEY ([PG_ID]) REFERENCES [PeerGroup] ([ID])
+);
+
 -- End of price surveys.
 
 -- RSR data (issue 8).
