@@ -150,6 +150,7 @@ CREATE TABLE [Vendor] (
     [FFVendorID] int NOT NULL,
     [StoreName] varchar(50) NOT NULL,
     [AliasName] varchar(50),
+    [VendorStatusCd] char(4), [ACHDataCd] char(4),
     [RetailCoordinator] varchar(40),
     [RCPhoneAreaCd] char(4),
     [RCPhoneNr] char(7),
@@ -250,6 +251,98 @@ CREATE TABLE [TrainingMethod] (
 
 -- Read-only lists (issue 3).
 
+CREATE TABLE [ChainAddress] (
+    [ID] uniqueidentifier NOT NULL,
+    [Chain_ID] uniqueidentifier NOT NULL,
+    [AddressTypeCd] char(4),
+    [StreetAddrLine1] varchar(30),
+    [StreetAddrLine2] varchar(30),
+    [Location] varchar(50),
+    [Suite] char(5),
+    [POBox] varchar(10),
+    [City] varchar(30) NOT NULL,
+    [State] char(2) NOT NULL,
+    [ZipCode] char(5) NOT NULL,
+    [ZipPlus4] char(4),
+    [CountyNm] varchar(13),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Chain_ID]) REFERENCES [VendorChain] ([ID])
+);
+
+CREATE TABLE [ChainContact] (
+    [ID] uniqueidentifier NOT NULL,
+    [Chain_ID] uniqueidentifier NOT NULL,
+    [FirstName] varchar(30) NOT NULL,
+    [LastName] varchar(30) NOT NULL,
+    [ContactTypeCd] char(4),
+    [ContactTitle] varchar(30),
+    [BusPhoneNr] char(7),
+    [BusPhoneAreaCd] char(3),
+    [BusFaxNr] char(7),
+    [BusFaxAreaCd] char(3),
+    [EmailAddress] varchar(50),
+    [AddressTypeCd] char(4),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Chain_ID]) REFERENCES [VendorChain] ([ID])
+);
+
+-- Wholesaler: WholesalersDataset's Wholesaler columns (WholesalerDatasetReadOnly reads a subset).
+CREATE TABLE [Wholesaler] (
+    [ID] uniqueidentifier NOT NULL,
+    [Name] varchar(50) NOT NULL,
+    [GroceryIn] bit NOT NULL,
+    [PharmacyIn] bit NOT NULL,
+    [FormulaIn] bit NOT NULL,
+    [BusinessAreaCode] char(3),
+    [BusPhoneNr] char(7),
+    [BusPhoneExt] char(5),
+    [AltBusinessAreaCode] char(3),
+    [AltBusPhoneNr] char(7),
+    [AltBusPhoneExt] char(5),
+    [BusFaxNr] char(7),
+    [BusFaxAreaCd] char(3),
+    [EmailAddress] varchar(50),
+    [TaxID] char(15),
+    [LicenseNr] varchar(30),
+    [StateAbbreviation] char(2),
+    [Status] char(1) NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID])
+);
+
+CREATE TABLE [WholesalerAddress] (
+    [ID] uniqueidentifier NOT NULL,
+    [Wholesaler_ID] uniqueidentifier NOT NULL,
+    [AddressTypeCd] char(4),
+    [StreetAddrLine1] varchar(30),
+    [StreetAddrLine2] varchar(30),
+    [Location] varchar(50),
+    [Suite] char(5),
+    [POBox] varchar(10),
+    [City] varchar(30) NOT NULL,
+    [State] char(2) NOT NULL,
+    [ZipCode] char(5) NOT NULL,
+    [ZipPlus4] char(4),
+    [CountyNm] varchar(13),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Wholesaler_ID]) REFERENCES [Wholesaler] ([ID])
+);
+
 -- End of read-only lists.
 
 -- Peer groups and group training (issue 4).
@@ -257,6 +350,30 @@ CREATE TABLE [TrainingMethod] (
 -- End of peer groups and group training.
 
 -- Owners (issue 5).
+
+-- CodeType, Code: the code lists; OwnerAddress.AddressTypeCd and Vendor.VendorStatusCd are Code.AssignedCd values.
+CREATE TABLE [CodeType] (
+    [ID] uniqueidentifier NOT NULL,
+    [ShortDc] varchar(25) NOT NULL,
+    PRIMARY KEY ([ID])
+);
+
+CREATE TABLE [Code] (
+    [ID] uniqueidentifier NOT NULL,
+    [CT_ID] uniqueidentifier NOT NULL,
+    [AssignedCd] char(4) NOT NULL,
+    [ShortDc] varchar(50) NOT NULL,
+    [DisplaySeqNr] smallint,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([CT_ID]) REFERENCES [CodeType] ([ID])
+);
+
+-- LocalAgency: OwnerVendorList's FFLocalAgencyID, by Vendor.LA_ID.
+CREATE TABLE [LocalAgency] (
+    [ID] uniqueidentifier NOT NULL,
+    [FFLocalAgencyID] smallint NOT NULL,
+    PRIMARY KEY ([ID])
+);
 
 -- End of owners.
 
@@ -427,6 +544,128 @@ CREATE TABLE [DetailProductPeerGroup] (
 -- End of price surveys.
 
 -- RSR data (issue 8).
+-- VendorAdjustment shows no date column: AdjustmentDt is the one its period bound needs.
+CREATE TABLE [VendorAdjustment] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    [AdjustmentDt] datetime NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [ClaimErrorFile] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+CREATE TABLE [VendorNoticeofChange] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
+
+-- ARF: ARFName, ARFFileName and X993VersionCd are the look-ups ARFD4/ARFD5 show; it shows no date column:
+-- FileDt is the one its period bound needs.
+CREATE TABLE [ARF] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    [VendorAdj_ID] uniqueidentifier,
+    [ARFName] varchar(50),
+    [ARFFileName] varchar(50),
+    [X993VersionCd] char(4),
+    [FileDt] datetime,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID]),
+    FOREIGN KEY ([VendorAdj_ID]) REFERENCES [VendorAdjustment] ([ID])
+);
+
+CREATE TABLE [ARFD4] (
+    [ID] uniqueidentifier NOT NULL,
+    [ARF_ID] uniqueidentifier NOT NULL,
+    [EBTC_ID] uniqueidentifier,
+    [EBTCI_ID] uniqueidentifier,
+    [ClaimedAmt] money NOT NULL,
+    [DiscountAmt] money NOT NULL,
+    [PaidAmt] money NOT NULL,
+    [POSCC] varchar(12),
+    [MRCCd] char(4) NOT NULL,
+    [TraceNr] int,
+    [RecSeqNr] int NOT NULL,
+    [Terminal] varchar(8),
+    [IncludeVenAdjIn] bit,
+    [OutsideHoursCd] char(4),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    [TransmissionDtTime] datetimeoffset NOT NULL,
+    [LocalTxnDtTime] datetimeoffset NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([ARF_ID]) REFERENCES [ARF] ([ID])
+);
+
+CREATE TABLE [ARFE2] (
+    [ID] uniqueidentifier NOT NULL,
+    [ARFD4_ID] uniqueidentifier NOT NULL,
+    [CategoryNr] tinyint NOT NULL,
+    [SubCategoryNr] smallint NOT NULL,
+    [PurchasedUnits] decimal(9,2) NOT NULL,
+    [DP_ID] uniqueidentifier,
+    [DPI_ID] uniqueidentifier,
+    [ClaimedAmt] money NOT NULL,
+    [PaidAmt] money NOT NULL,
+    [MRCCd] char(4) NOT NULL,
+    [OrigAddSeqNr] smallint NOT NULL,
+    [ItemDiscountAmt] money,
+    [UPCPLULength] tinyint,
+    [IncludeVenAdjIn] bit,
+    [HRVACd] char(4),
+    [PriceAmt] money,
+    [StandardDeviation] decimal(9,4),
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [ModifyStfpID] uniqueidentifier NOT NULL,
+    [ModifyDt] datetime NOT NULL,
+    [RequestedUnits] decimal(9,2),
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([ARFD4_ID]) REFERENCES [ARFD4] ([ID])
+);
+
+-- ARFD5: VendorDataset's ARFD5 columns; VendorRSRDataset's ARFD5Adjustment reads this table too.
+CREATE TABLE [ARFD5] (
+    [ID] uniqueidentifier NOT NULL,
+    [ARF_ID] uniqueidentifier NOT NULL,
+    [VendorAdj_ID] uniqueidentifier,
+    [AdjustCd] char(4) NOT NULL,
+    [AdjustAmt] money NOT NULL,
+    [CardNr] decimal(19,0),
+    [OrigMessageTypeCd] char(4),
+    [OrigSysTraceAuditNr] int,
+    [OrigAcqInstID] varchar(11),
+    [AdjustMemo] varchar(44) NOT NULL,
+    [InsertStfpID] uniqueidentifier NOT NULL,
+    [InsertDt] datetime NOT NULL,
+    [OrigDtTime] datetime,
+    [MessageTypeCd] char(4),
+    [MRCCd] char(4),
+    [TransmissionDtTime] datetimeoffset,
+    [LocalTxnDtTime] datetimeoffset,
+    [InitiatingUserID] varchar(50),
+    [WorkstationID] varchar(20),
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([ARF_ID]) REFERENCES [ARF] ([ID]),
+    FOREIGN KEY ([VendorAdj_ID]) REFERENCES [VendorAdjustment] ([ID])
+);
+
+CREATE TABLE [ScannedDocument] (
+    [ID] uniqueidentifier NOT NULL,
+    [Vend_ID] uniqueidentifier NOT NULL,
+    PRIMARY KEY ([ID]),
+    FOREIGN KEY ([Vend_ID]) REFERENCES [Vendor] ([ID])
+);
 
 -- End of RSR data.
 
