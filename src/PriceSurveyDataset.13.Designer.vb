@@ -187,6 +187,7 @@ Partial Public Class PriceSurveyDataset
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
+            ' Types from the column names and the neighbouring tables (SurveyList, SurveyResult).
             Me.columnID = New Global.System.Data.DataColumn("ID", GetType(System.Guid), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
             Me.columnSL_ID = New Global.System.Data.DataColumn("SL_ID", GetType(System.Guid), Nothing, Global.System.Data.MappingType.Element)

@@ -116,6 +116,7 @@ Namespace PriceSurveyDatasetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
+            ' Name and ContainerSizeCd (read-only) come from the container, ProductContainer.
             Me._commandCollection(0).CommandText = "SELECT ProductContainer.ContainerSizeCd, ProductContainer.Name, ContainerPeerGro"& _ 
                 "up.PG_ID, ContainerPeerGroup.PriceAmt, ContainerPeerGroup.StandardDeviation, Con"& _ 
                 "tainerPeerGroup.Factor, ContainerPeerGroup.PCon_ID, ContainerPeerGroup.ID AS Con"& _ 

@@ -115,6 +115,7 @@ Namespace PriceSurveyDatasetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
+            ' Each vendor with its latest VendorPGFactors record (no later RecordedDt) and that record's PeerGroup.
             Me._commandCollection(0).CommandText = "SELECT Vendor.LA_ID, Vendor.FFVendorID, Vendor.StoreName, Vendor.ID, VendorPGFac"& _ 
                 "tors.[50PercentIn] AS WIC50Percent, PeerGroup.PeerGroupNumber, VendorPGFactors.P"& _ 
                 "GStoreTypeCd, VendorPGFactors.PG_ID AS PeerGroupID FROM Vendor INNER JOIN Vendor"& _ 

@@ -163,6 +163,7 @@ Namespace PriceSurveyDatasetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
+            ' cvv (read-only) is the product's DetailProduct.CVVIn.
             Me._commandCollection(0).CommandText = "SELECT SurveyProduct.ID, SurveyProduct.SV_ID, SurveyProduct.DP_ID, SurveyProduct"& _ 
                 ".PriceAmt, SurveyProduct.ExternalIn, SurveyProduct.InsertStfpID, SurveyProduct.I"& _ 
                 "nsertDt, SurveyProduct.ModifyStfpID, SurveyProduct.ModifyDt, DetailProduct.CVVIn"& _ 

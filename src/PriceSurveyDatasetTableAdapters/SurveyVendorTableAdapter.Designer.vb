@@ -167,6 +167,7 @@ Namespace PriceSurveyDatasetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
+            ' Read-only counts over the vendor's SurveyProduct rows: priced (PriceAmt set), cvv and non-cvv products (DetailProduct.CVVIn).
             Me._commandCollection(0).CommandText = "SELECT ID, PS_ID, Vend_ID, ReceivedDt, Completeddt, InsertStfpID, InsertDt, Modi"& _ 
                 "fyStfpID, ModifyDt, (SELECT COUNT(*) FROM SurveyProduct WHERE (SurveyProduct.SV_"& _ 
                 "ID = SurveyVendor.ID) AND (SurveyProduct.PriceAmt IS NOT NULL)) AS ProductRespon"& _ 
