@@ -1,5 +1,4 @@
 Imports TALMEBEX.Services.VendorManagement.Datasets
-Imports Xunit
 
 <Collection("Database")>
 Public Class PeerGroupTrainingTests
