@@ -1130,6 +1130,32 @@ Partial Public Class VendorRSRDataset
         
         Private columnID As Global.System.Data.DataColumn
         
+        Private columnLA_ID As Global.System.Data.DataColumn
+        
+        Private columnVOwn_ID As Global.System.Data.DataColumn
+        
+        Private columnChain_ID As Global.System.Data.DataColumn
+        
+        Private columnFFVendorID As Global.System.Data.DataColumn
+        
+        Private columnStoreName As Global.System.Data.DataColumn
+        
+        Private columnAliasName As Global.System.Data.DataColumn
+        
+        Private columnRetailCoordinator As Global.System.Data.DataColumn
+        
+        Private columnRCPhoneAreaCd As Global.System.Data.DataColumn
+        
+        Private columnRCPhoneNr As Global.System.Data.DataColumn
+        
+        Private columnInsertStfpID As Global.System.Data.DataColumn
+        
+        Private columnInsertDt As Global.System.Data.DataColumn
+        
+        Private columnModifyStfpID As Global.System.Data.DataColumn
+        
+        Private columnModifyDt As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Sub New()
@@ -1168,18 +1194,174 @@ Partial Public Class VendorRSRDataset
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property LA_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLA_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property VOwn_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVOwn_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property Chain_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChain_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property FFVendorIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFFVendorID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property StoreNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStoreName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property AliasNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAliasName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property RetailCoordinatorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRetailCoordinator
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property RCPhoneAreaCdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRCPhoneAreaCd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property RCPhoneNrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRCPhoneNr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property InsertStfpIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInsertStfpID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property InsertDtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInsertDt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property ModifyStfpIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnModifyStfpID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property ModifyDtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnModifyDt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnID = MyBase.Columns("ID")
+            Me.columnLA_ID = MyBase.Columns("LA_ID")
+            Me.columnVOwn_ID = MyBase.Columns("VOwn_ID")
+            Me.columnChain_ID = MyBase.Columns("Chain_ID")
+            Me.columnFFVendorID = MyBase.Columns("FFVendorID")
+            Me.columnStoreName = MyBase.Columns("StoreName")
+            Me.columnAliasName = MyBase.Columns("AliasName")
+            Me.columnRetailCoordinator = MyBase.Columns("RetailCoordinator")
+            Me.columnRCPhoneAreaCd = MyBase.Columns("RCPhoneAreaCd")
+            Me.columnRCPhoneNr = MyBase.Columns("RCPhoneNr")
+            Me.columnInsertStfpID = MyBase.Columns("InsertStfpID")
+            Me.columnInsertDt = MyBase.Columns("InsertDt")
+            Me.columnModifyStfpID = MyBase.Columns("ModifyStfpID")
+            Me.columnModifyDt = MyBase.Columns("ModifyDt")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitClass()
+            ' Columns of the database table Vendor as VendorDataset's Vendor table shows them.
             Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Global.System.Guid), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
+            Me.columnLA_ID = New Global.System.Data.DataColumn("LA_ID", GetType(Global.System.Guid), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLA_ID)
+            Me.columnVOwn_ID = New Global.System.Data.DataColumn("VOwn_ID", GetType(Global.System.Guid), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVOwn_ID)
+            Me.columnChain_ID = New Global.System.Data.DataColumn("Chain_ID", GetType(Global.System.Guid), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChain_ID)
+            Me.columnFFVendorID = New Global.System.Data.DataColumn("FFVendorID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFFVendorID)
+            Me.columnStoreName = New Global.System.Data.DataColumn("StoreName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStoreName)
+            Me.columnAliasName = New Global.System.Data.DataColumn("AliasName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAliasName)
+            Me.columnRetailCoordinator = New Global.System.Data.DataColumn("RetailCoordinator", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRetailCoordinator)
+            Me.columnRCPhoneAreaCd = New Global.System.Data.DataColumn("RCPhoneAreaCd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRCPhoneAreaCd)
+            Me.columnRCPhoneNr = New Global.System.Data.DataColumn("RCPhoneNr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRCPhoneNr)
+            Me.columnInsertStfpID = New Global.System.Data.DataColumn("InsertStfpID", GetType(Global.System.Guid), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInsertStfpID)
+            Me.columnInsertDt = New Global.System.Data.DataColumn("InsertDt", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInsertDt)
+            Me.columnModifyStfpID = New Global.System.Data.DataColumn("ModifyStfpID", GetType(Global.System.Guid), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnModifyStfpID)
+            Me.columnModifyDt = New Global.System.Data.DataColumn("ModifyDt", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnModifyDt)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnLA_ID.AllowDBNull = false
+            Me.columnFFVendorID.AllowDBNull = false
+            Me.columnStoreName.AllowDBNull = false
+            Me.columnStoreName.MaxLength = 50
+            Me.columnAliasName.MaxLength = 50
+            Me.columnRetailCoordinator.MaxLength = 40
+            Me.columnRCPhoneAreaCd.MaxLength = 4
+            Me.columnRCPhoneNr.MaxLength = 7
+            Me.columnInsertStfpID.AllowDBNull = false
+            Me.columnInsertDt.AllowDBNull = false
+            Me.columnModifyStfpID.AllowDBNull = false
+            Me.columnModifyDt.AllowDBNull = false
             Me.Namespace = "http://tempuri.org/VendorRSRDataset.xsd"
         End Sub
         

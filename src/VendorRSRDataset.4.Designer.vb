@@ -1536,6 +1536,173 @@ Partial Public Class VendorRSRDataset
                 Me(Me.tableRSRVendor.IDColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property LA_ID() As System.Guid
+            Get
+                Return CType(Me(Me.tableRSRVendor.LA_IDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableRSRVendor.LA_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property VOwn_ID() As System.Guid
+            Get
+                Try 
+                    Return CType(Me(Me.tableRSRVendor.VOwn_IDColumn),Global.System.Guid)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VOwn_ID' in table 'RSRVendor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRSRVendor.VOwn_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property Chain_ID() As System.Guid
+            Get
+                Try 
+                    Return CType(Me(Me.tableRSRVendor.Chain_IDColumn),Global.System.Guid)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Chain_ID' in table 'RSRVendor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRSRVendor.Chain_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property FFVendorID() As Integer
+            Get
+                Return CType(Me(Me.tableRSRVendor.FFVendorIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableRSRVendor.FFVendorIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property StoreName() As String
+            Get
+                Return CType(Me(Me.tableRSRVendor.StoreNameColumn),String)
+            End Get
+            Set
+                Me(Me.tableRSRVendor.StoreNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property AliasName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRSRVendor.AliasNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AliasName' in table 'RSRVendor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRSRVendor.AliasNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property RetailCoordinator() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRSRVendor.RetailCoordinatorColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RetailCoordinator' in table 'RSRVendor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRSRVendor.RetailCoordinatorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property RCPhoneAreaCd() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRSRVendor.RCPhoneAreaCdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RCPhoneAreaCd' in table 'RSRVendor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRSRVendor.RCPhoneAreaCdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property RCPhoneNr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRSRVendor.RCPhoneNrColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RCPhoneNr' in table 'RSRVendor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRSRVendor.RCPhoneNrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property InsertStfpID() As System.Guid
+            Get
+                Return CType(Me(Me.tableRSRVendor.InsertStfpIDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableRSRVendor.InsertStfpIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property InsertDt() As Date
+            Get
+                Return CType(Me(Me.tableRSRVendor.InsertDtColumn),Date)
+            End Get
+            Set
+                Me(Me.tableRSRVendor.InsertDtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property ModifyStfpID() As System.Guid
+            Get
+                Return CType(Me(Me.tableRSRVendor.ModifyStfpIDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableRSRVendor.ModifyStfpIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property ModifyDt() As Date
+            Get
+                Return CType(Me(Me.tableRSRVendor.ModifyDtColumn),Date)
+            End Get
+            Set
+                Me(Me.tableRSRVendor.ModifyDtColumn) = value
+            End Set
+        End Property
     End Class
     
     '''<summary>

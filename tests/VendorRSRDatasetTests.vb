@@ -24,6 +24,7 @@ Public Class VendorRSRDatasetTests
 
         Assert.Same(ds, result)
         Assert.Equal({"0000000000A1"}, Ids(ds.RSRVendor))
+        Assert.Equal("Store A", CType(ds.RSRVendor.Rows(0), VendorRSRDataset.RSRVendorRow).StoreName)
         Assert.Equal({"0000000000A1"}, Ids(ds.ARF))
         Assert.Equal({"0000000000A1"}, Ids(ds.ARFD4))
         Assert.Equal({"0000000000A1"}, Ids(ds.ARFE2))
