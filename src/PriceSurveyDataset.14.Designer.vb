@@ -111,28 +111,6 @@ Partial Public Class PriceSurveyDataset
                 Me(Me.tablePeerGroupVendor.PeerGroupIDColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPGStoreTypeCdNull() As Boolean
-            Return Me.IsNull(Me.tablePeerGroupVendor.PGStoreTypeCdColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPGStoreTypeCdNull()
-            Me(Me.tablePeerGroupVendor.PGStoreTypeCdColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetDetailProductPGReadOnlyRows() As DetailProductPGReadOnlyRow()
-            If (Me.Table.ChildRelations("FK_PeerGroup_DetailProductPeerGroup") Is Nothing) Then
-                Return New DetailProductPGReadOnlyRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_PeerGroup_DetailProductPeerGroup")),DetailProductPGReadOnlyRow())
-            End If
-        End Function
     End Class
     
     '''<summary>
@@ -258,30 +236,6 @@ Partial Public Class PriceSurveyDataset
                 Me(Me.tableContainerPeerGroupReadOnly.EffectiveDtColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsContainerSizeCdNull() As Boolean
-            Return Me.IsNull(Me.tableContainerPeerGroupReadOnly.ContainerSizeCdColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetContainerSizeCdNull()
-            Me(Me.tableContainerPeerGroupReadOnly.ContainerSizeCdColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsStandardDeviationNull() As Boolean
-            Return Me.IsNull(Me.tableContainerPeerGroupReadOnly.StandardDeviationColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetStandardDeviationNull()
-            Me(Me.tableContainerPeerGroupReadOnly.StandardDeviationColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -417,17 +371,6 @@ Partial Public Class PriceSurveyDataset
             End Get
             Set
                 Me(Me.tablePriceSurvey.ModifyDtColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SurveyListRow() As SurveyListRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_SurveyList_PriceSurvey")),SurveyListRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_SurveyList_PriceSurvey"))
             End Set
         End Property
         
@@ -592,28 +535,6 @@ Partial Public Class PriceSurveyDataset
                 Me(Me.tableContainerPeerGroup.EffectiveDtColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsStandardDeviationNull() As Boolean
-            Return Me.IsNull(Me.tableContainerPeerGroup.StandardDeviationColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetStandardDeviationNull()
-            Me(Me.tableContainerPeerGroup.StandardDeviationColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetSurveyResultsDetailRows() As SurveyResultsDetailRow()
-            If (Me.Table.ChildRelations("FK_ContainerPeerGroup_SurveyResultsDetail") Is Nothing) Then
-                Return New SurveyResultsDetailRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_ContainerPeerGroup_SurveyResultsDetail")),SurveyResultsDetailRow())
-            End If
-        End Function
     End Class
     
     '''<summary>
@@ -772,52 +693,6 @@ Partial Public Class PriceSurveyDataset
                 Me(Me.tableDetailProductPGReadOnly.EffectiveDtColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PeerGroupVendorRow() As PeerGroupVendorRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_PeerGroup_DetailProductPeerGroup")),PeerGroupVendorRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_PeerGroup_DetailProductPeerGroup"))
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DetailProductsRow() As DetailProductsRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_DetailProduct_DetailProductPeerGroup")),DetailProductsRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_DetailProduct_DetailProductPeerGroup"))
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsSubCatLevelInNull() As Boolean
-            Return Me.IsNull(Me.tableDetailProductPGReadOnly.SubCatLevelInColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetSubCatLevelInNull()
-            Me(Me.tableDetailProductPGReadOnly.SubCatLevelInColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsStandardDeviationNull() As Boolean
-            Return Me.IsNull(Me.tableDetailProductPGReadOnly.StandardDeviationColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetStandardDeviationNull()
-            Me(Me.tableDetailProductPGReadOnly.StandardDeviationColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -952,41 +827,6 @@ Partial Public Class PriceSurveyDataset
                 Me(Me.tableSurveyProduct.cvvColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SurveyVendorRow() As SurveyVendorRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_SurveyVendors_SurveyProduct")),SurveyVendorRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_SurveyVendors_SurveyProduct"))
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPriceAmtNull() As Boolean
-            Return Me.IsNull(Me.tableSurveyProduct.PriceAmtColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPriceAmtNull()
-            Me(Me.tableSurveyProduct.PriceAmtColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscvvNull() As Boolean
-            Return Me.IsNull(Me.tableSurveyProduct.cvvColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcvvNull()
-            Me(Me.tableSurveyProduct.cvvColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -1072,62 +912,6 @@ Partial Public Class PriceSurveyDataset
                 Me(Me.tableDetailProducts.PCon_IDColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUPCNull() As Boolean
-            Return Me.IsNull(Me.tableDetailProducts.UPCColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUPCNull()
-            Me(Me.tableDetailProducts.UPCColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsQuantityNull() As Boolean
-            Return Me.IsNull(Me.tableDetailProducts.QuantityColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetQuantityNull()
-            Me(Me.tableDetailProducts.QuantityColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsContainerSizeCdNull() As Boolean
-            Return Me.IsNull(Me.tableDetailProducts.ContainerSizeCdColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetContainerSizeCdNull()
-            Me(Me.tableDetailProducts.ContainerSizeCdColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetSurveyListDetailRows() As SurveyListDetailRow()
-            If (Me.Table.ChildRelations("FK_DetailProduct_SurveyListDetail") Is Nothing) Then
-                Return New SurveyListDetailRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_DetailProduct_SurveyListDetail")),SurveyListDetailRow())
-            End If
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetDetailProductPGReadOnlyRows() As DetailProductPGReadOnlyRow()
-            If (Me.Table.ChildRelations("FK_DetailProduct_DetailProductPeerGroup") Is Nothing) Then
-                Return New DetailProductPGReadOnlyRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_DetailProduct_DetailProductPeerGroup")),DetailProductPGReadOnlyRow())
-            End If
-        End Function
     End Class
     
     '''<summary>
@@ -1135,72 +919,6 @@ Partial Public Class PriceSurveyDataset
     '''</summary>
     Partial Public Class SurveyVendorRow
         Inherits Global.System.Data.DataRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetReceivedDtNull()
-            Me(Me.tableSurveyVendor.ReceivedDtColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsCompleteddtNull() As Boolean
-            Return Me.IsNull(Me.tableSurveyVendor.CompleteddtColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetCompleteddtNull()
-            Me(Me.tableSurveyVendor.CompleteddtColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsProductResponsesNull() As Boolean
-            Return Me.IsNull(Me.tableSurveyVendor.ProductResponsesColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetProductResponsesNull()
-            Me(Me.tableSurveyVendor.ProductResponsesColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsContainsCVVProductNull() As Boolean
-            Return Me.IsNull(Me.tableSurveyVendor.ContainsCVVProductColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetContainsCVVProductNull()
-            Me(Me.tableSurveyVendor.ContainsCVVProductColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsContainsNonCVVProductNull() As Boolean
-            Return Me.IsNull(Me.tableSurveyVendor.ContainsNonCVVProductColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetContainsNonCVVProductNull()
-            Me(Me.tableSurveyVendor.ContainsNonCVVProductColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsNonCVVProductResponsesNull() As Boolean
-            Return Me.IsNull(Me.tableSurveyVendor.NonCVVProductResponsesColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetNonCVVProductResponsesNull()
-            Me(Me.tableSurveyVendor.NonCVVProductResponsesColumn) = Global.System.Convert.DBNull
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
