@@ -42,7 +42,12 @@ Friend Module TdsTypes
             ' Zero offset is left out, so that values compare equal to the data files' 'yyyy-MM-dd HH:mm:ss'.
             Return d.ToString("yyyy-MM-dd HH:mm:ss.FFFFFFF", Inv) & If(d.Offset = TimeSpan.Zero, "", d.ToString(" zzz", Inv))
         End If
-        If TypeOf value Is Decimal Then Return CDbl(value)
+        If TypeOf value Is Decimal Then
+            Dim m = DirectCast(value, Decimal)
+            ' A whole number that fits 64 bits (a card number) stays exact; other decimals go as REAL.
+            If m = Decimal.Truncate(m) AndAlso m >= Long.MinValue AndAlso m <= Long.MaxValue Then Return CLng(m)
+            Return CDbl(m)
+        End If
         If TypeOf value Is TimeSpan Then Return DirectCast(value, TimeSpan).ToString("c", Inv)
         Return value
     End Function
