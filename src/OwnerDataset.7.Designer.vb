@@ -315,7 +315,7 @@ Partial Public Class OwnerDataset
         Public Property ID() As System.Guid
             Get
                 Dim value As Object = Me(Me.tableOwnerVendorList.IDColumn)
-                If (value Is Nothing) Then
+                If ((value Is Nothing) OrElse Global.System.Convert.IsDBNull(value)) Then
                     Return New System.Guid()
                 Else
                     Return CType(value,System.Guid)
@@ -398,7 +398,7 @@ Partial Public Class OwnerDataset
         Public Property LA_ID() As System.Guid
             Get
                 Dim value As Object = Me(Me.tableOwnerVendorList.LA_IDColumn)
-                If (value Is Nothing) Then
+                If ((value Is Nothing) OrElse Global.System.Convert.IsDBNull(value)) Then
                     Return New System.Guid()
                 Else
                     Return CType(value,System.Guid)
