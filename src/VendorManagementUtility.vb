@@ -28,25 +28,34 @@ Public Class VendorManagementUtility
                 Dim cmd As SqlCommand
 
                 cmd = cn.CreateCommand
+                cmd.CommandType = CommandType.Text
+                cn.Open()
+                Const maxParamsPerBatch As Integer = 2000
                 Dim sqlCommandString As String = String.Empty
                 Dim index As Integer = 0
                 For Each fi As String In fiNumbers
                     Dim paramName As String = "@fi" & index
-                    ' Each number gets its own parameter and its own UPDATE, so one batch marks
-                    ' the whole list. A list of three gives @fi0 to @fi2 and three statements.
+                    ' Each number gets its own parameter and its own UPDATE, so each batch marks
+                    ' its part of the list. A list of three gives @fi0 to @fi2 and three statements.
                     sqlCommandString = sqlCommandString & "Update dbo.FI set complianceBuyIn = 1 where fi_nr = " & paramName & ";" & vbNewLine
                     ' A null number is sent as an empty string rather than as DBNull.
                     cmd.Parameters.AddWithValue(paramName, If(fi, String.Empty))
                     index += 1
+                    If index = maxParamsPerBatch Then
+                        cmd.CommandText = sqlCommandString
+                        cmd.ExecuteNonQuery()
+                        cmd.Parameters.Clear()
+                        sqlCommandString = String.Empty
+                        index = 0
+                    End If
                 Next
 
-                ' An empty list leaves the command text empty, and ExecuteNonQuery then throws.
-                ' SQL Server accepts at most 2100 parameters per request, so longer lists fail.
-                cmd.CommandText = sqlCommandString
-                cmd.CommandType = CommandType.Text
-
-                cn.Open()
-                cmd.ExecuteNonQuery()
+                ' An empty list runs nothing. SQL Server accepts at most 2100 parameters
+                ' per request, so longer lists are sent in several batches.
+                If index > 0 Then
+                    cmd.CommandText = sqlCommandString
+                    cmd.ExecuteNonQuery()
+                End If
 
                 cmd.Dispose()
             End Using

@@ -142,6 +142,9 @@ Friend Class TdsSession
             If name <> "#10" AndAlso Not name.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
                 Throw New NotSupportedException($"The stand-in runs no stored procedures but sp_executesql ({name}).")
             End If
+            If values.Count - 2 > 2100 Then
+                Throw New InvalidOperationException("The incoming request has too many parameters. The server supports a maximum of 2100 parameters.")
+            End If
             Dim parameters As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
             For Each p In values.Skip(2)
                 parameters(p.Key) = p.Value
